@@ -208,8 +208,8 @@ Partial Class Form1
         '
         '
         '
-        Me.LabelX3.BackgroundStyle.Class = ""
-        Me.LabelX3.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.sharestat.BackgroundStyle.Class = ""
+        Me.sharestat.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         Me.sharestat.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.sharestat.Location = New System.Drawing.Point(585, 303)
         Me.sharestat.Name = "sharestat"
@@ -358,8 +358,8 @@ Partial Class Form1
         '
         '
         '
-        Me.LabelX4.BackgroundStyle.Class = ""
-        Me.LabelX4.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.Label4.BackgroundStyle.Class = ""
+        Me.Label4.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         Me.Label4.Location = New System.Drawing.Point(92, 186)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(180, 23)

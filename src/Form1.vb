@@ -56,6 +56,7 @@ Public Class Form1
 
         Catch ex As Exception
             'error handle
+            MsgBox("Error occurred while trying to list this folder." & vbCrLf & ex.Message)
         End Try
 
     End Sub
@@ -67,7 +68,9 @@ Public Class Form1
             Exit Sub
         End If
 
-        ' Item text holds the full path, so it can be passed straight back to populate.
+        ' Item text holds the full path, so it can be passed straight back to populate. Files are
+        ' not opened.
+        If Not My.Computer.FileSystem.DirectoryExists(ListViewEx1.FocusedItem.Text) Then Exit Sub
         ComboBoxEx1.Text = ListViewEx1.FocusedItem.Text
 
         populate(ComboBoxEx1.Text)
@@ -85,7 +88,7 @@ Public Class Form1
 
             Dim objOutParams As ManagementBaseObject = objShareClass.InvokeMethod("Create", objInParams, Nothing)
             ' Any nonzero ReturnValue from Win32_Share.Create counts as a failure. If an exception
-            ' is thrown instead, it is swallowed and the status is left as it was.
+            ' is thrown instead (no folder selected, or WMI fails), it counts as a failure too.
             If Convert.ToUInt32(objOutParams.Properties("ReturnValue").Value) <> 0 Then
                 sharestat.Text = "FAILED!"
                 sharestat.ForeColor = Color.Red
@@ -97,6 +100,9 @@ Public Class Form1
             ' off, so every action's result shows for about two seconds.
             Upstat.Enabled = True
         Catch ex As Exception
+            sharestat.Text = "FAILED!"
+            sharestat.ForeColor = Color.Red
+            Upstat.Enabled = True
         End Try
     End Sub
 
@@ -122,12 +128,12 @@ Public Class Form1
             ' quote is not doubled again. Example: a'b\c becomes a\'b\\c.
             objItems = objWMIService.ExecQuery("SELECT * FROM Win32_Share WHERE Name = '" & Replace(Replace(shareName, "\", "\\"), "'", "\'") & "'")
 
-            ' A name that matches no share deletes nothing and still reports SUCCESS below.
+            ' A name that matches no share deletes nothing and reports FAILED! below.
             For Each objItem In objItems
                 objItem.Delete()
             Next
-            sharestat.Text = "SUCCESS!"
-            sharestat.ForeColor = Color.ForestGreen
+            sharestat.Text = If(objItems.Count > 0, "SUCCESS!", "FAILED!")
+            sharestat.ForeColor = If(objItems.Count > 0, Color.ForestGreen, Color.Red)
         Catch WmiException As Exception
             MsgBox("Error occurred while trying to remove shares on remote pc." _
                     & vbCrLf & "Check if you have the necessary rights and/or that the pcis turned on." _

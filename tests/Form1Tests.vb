@@ -25,7 +25,7 @@ Public Class Form1Tests
     End Function
 
     <Fact>
-    Public Sub BrowseListsTheFolderAndOpensSubfolderAndParent()
+    Public Sub BrowseListsTheFolderAndOpensSubfolderAndParentButNotAFile()
         Dim root = MakeFolder()
         Using form = Open(root)
             Dim items = form.ListViewEx1.Items
@@ -38,6 +38,10 @@ Public Class Form1Tests
             Assert.Equal(1, items.Count)
 
             DoubleClick(form, 0)
+            Assert.Equal(root, form.ComboBoxEx1.Text)
+            Assert.Equal(3, items.Count)
+
+            DoubleClick(form, 2)
             Assert.Equal(root, form.ComboBoxEx1.Text)
             Assert.Equal(3, items.Count)
         End Using
