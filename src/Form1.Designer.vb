@@ -31,7 +31,7 @@ Partial Class Form1
         Me.MetroAppButton1 = New DevComponents.DotNetBar.Metro.MetroAppButton()
         Me.ListViewEx1 = New DevComponents.DotNetBar.Controls.ListViewEx()
         Me.FileName = New System.Windows.Forms.ColumnHeader()
-        Me.IsDir = New System.Windows.Forms.ColumnHeader()
+        Me.FileSize = New System.Windows.Forms.ColumnHeader()
         Me.DateAdded = New System.Windows.Forms.ColumnHeader()
         Me.ComboBoxEx1 = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.ButtonX1 = New DevComponents.DotNetBar.ButtonX()
@@ -103,7 +103,7 @@ Partial Class Form1
         '
         Me.ListViewEx1.Border.Class = "ListViewBorder"
         Me.ListViewEx1.Border.CornerType = DevComponents.DotNetBar.eCornerType.Square
-        Me.ListViewEx1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.FileName, Me.IsDir, Me.DateAdded})
+        Me.ListViewEx1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.FileName, Me.FileSize, Me.DateAdded})
         Me.ListViewEx1.FullRowSelect = True
         Me.ListViewEx1.Location = New System.Drawing.Point(12, 38)
         Me.ListViewEx1.Name = "ListViewEx1"
@@ -117,10 +117,10 @@ Partial Class Form1
         Me.FileName.Text = "File Name"
         Me.FileName.Width = 349
         '
-        'IsDir
+        'FileSize
         '
-        Me.IsDir.Text = "Size"
-        Me.IsDir.Width = 71
+        Me.FileSize.Text = "Size"
+        Me.FileSize.Width = 71
         '
         'DateAdded
         '
@@ -494,7 +494,7 @@ Partial Class Form1
     Friend WithEvents FileName As System.Windows.Forms.ColumnHeader
     Friend WithEvents DateAdded As System.Windows.Forms.ColumnHeader
     Friend WithEvents ComboBoxEx1 As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents IsDir As System.Windows.Forms.ColumnHeader
+    Friend WithEvents FileSize As System.Windows.Forms.ColumnHeader
     Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents TextBoxX1 As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
